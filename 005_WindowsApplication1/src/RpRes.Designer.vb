@@ -1,0 +1,137 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class RpRes
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.mRestaurantBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.DataSet3 = New WindowsApplication1.DataSet3()
+        Me.mRestaurantTableAdapter = New WindowsApplication1.DataSet3TableAdapters.mRestaurantTableAdapter()
+        Me.DataSet2 = New WindowsApplication1.DataSet2()
+        Me.mPersonalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.mPersonalTableAdapter = New WindowsApplication1.DataSet2TableAdapters.mPersonalTableAdapter()
+        CType(Me.mRestaurantBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.mPersonalBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "DataSet1"
+        ReportDataSource1.Value = Me.mRestaurantBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "WindowsApplication1.RpRes.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(1664, 779)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"รหัสประจำร้านอาหาร"})
+        Me.ComboBox1.Location = New System.Drawing.Point(1157, 3)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(151, 21)
+        Me.ComboBox1.TabIndex = 6
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(1489, 1)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(75, 23)
+        Me.Button1.TabIndex = 5
+        Me.Button1.Text = "ค้นหา"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(1314, 3)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(169, 20)
+        Me.TextBox1.TabIndex = 4
+        '
+        'mRestaurantBindingSource
+        '
+        Me.mRestaurantBindingSource.DataMember = "mRestaurant"
+        Me.mRestaurantBindingSource.DataSource = Me.DataSet3
+        '
+        'DataSet3
+        '
+        Me.DataSet3.DataSetName = "DataSet3"
+        Me.DataSet3.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'mRestaurantTableAdapter
+        '
+        Me.mRestaurantTableAdapter.ClearBeforeFill = True
+        '
+        'DataSet2
+        '
+        Me.DataSet2.DataSetName = "DataSet2"
+        Me.DataSet2.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'mPersonalBindingSource
+        '
+        Me.mPersonalBindingSource.DataMember = "mPersonal"
+        Me.mPersonalBindingSource.DataSource = Me.DataSet2
+        '
+        'mPersonalTableAdapter
+        '
+        Me.mPersonalTableAdapter.ClearBeforeFill = True
+        '
+        'RpRes
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1664, 779)
+        Me.Controls.Add(Me.ComboBox1)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.TextBox1)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "RpRes"
+        Me.Text = "RpRes"
+        CType(Me.mRestaurantBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataSet2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.mPersonalBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents mRestaurantBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet3 As WindowsApplication1.DataSet3
+    Friend WithEvents mRestaurantTableAdapter As WindowsApplication1.DataSet3TableAdapters.mRestaurantTableAdapter
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents mPersonalBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataSet2 As WindowsApplication1.DataSet2
+    Friend WithEvents mPersonalTableAdapter As WindowsApplication1.DataSet2TableAdapters.mPersonalTableAdapter
+End Class
