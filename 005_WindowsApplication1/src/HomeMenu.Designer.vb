@@ -1,0 +1,117 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class HomeMenu
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lbl_user = New System.Windows.Forms.Label()
+        Me.FlowLayoutPanel1 = New System.Windows.Forms.FlowLayoutPanel()
+        Me.bt_basic = New System.Windows.Forms.Button()
+        Me.bt_import = New System.Windows.Forms.Button()
+        Me.bt_reshealt = New System.Windows.Forms.Button()
+        Me.bt_notify = New System.Windows.Forms.Button()
+        Me.bt_logout = New System.Windows.Forms.Button()
+        Me.FlowLayoutPanel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(20, 20)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "ผู้ใช้งาน :"
+        '
+        'lbl_user
+        '
+        Me.lbl_user.AutoSize = True
+        Me.lbl_user.Location = New System.Drawing.Point(100, 20)
+        Me.lbl_user.Name = "lbl_user"
+        '
+        'FlowLayoutPanel1
+        '
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_basic)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_import)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_reshealt)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_notify)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_logout)
+        Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
+        Me.FlowLayoutPanel1.Location = New System.Drawing.Point(20, 50)
+        Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(560, 400)
+        '
+        'bt_basic
+        '
+        Me.bt_basic.Name = "bt_basic"
+        Me.bt_basic.Size = New System.Drawing.Size(260, 32)
+        Me.bt_basic.Text = "การจัดการข้อมูลพื้นฐาน"
+        Me.bt_basic.UseVisualStyleBackColor = True
+        '
+        'bt_import
+        '
+        Me.bt_import.Name = "bt_import"
+        Me.bt_import.Size = New System.Drawing.Size(260, 32)
+        Me.bt_import.Text = "การรับเข้าอุปกรณ์"
+        Me.bt_import.UseVisualStyleBackColor = True
+        '
+        'bt_reshealt
+        '
+        Me.bt_reshealt.Name = "bt_reshealt"
+        Me.bt_reshealt.Size = New System.Drawing.Size(260, 32)
+        Me.bt_reshealt.Text = "การจัดการข้อมูลร้านอาหาร"
+        Me.bt_reshealt.UseVisualStyleBackColor = True
+        '
+        'bt_notify
+        '
+        Me.bt_notify.Name = "bt_notify"
+        Me.bt_notify.Size = New System.Drawing.Size(260, 32)
+        Me.bt_notify.Text = "แจ้งเตือนสุขภาพบุคคล"
+        Me.bt_notify.UseVisualStyleBackColor = True
+        '
+        'bt_logout
+        '
+        Me.bt_logout.Name = "bt_logout"
+        Me.bt_logout.Size = New System.Drawing.Size(260, 32)
+        Me.bt_logout.Text = "ออกจากระบบ"
+        Me.bt_logout.UseVisualStyleBackColor = True
+        '
+        'HomeMenu
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(600, 470)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lbl_user)
+        Me.Controls.Add(Me.FlowLayoutPanel1)
+        Me.Name = "HomeMenu"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "เมนูหลัก"
+        Me.FlowLayoutPanel1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lbl_user As System.Windows.Forms.Label
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents bt_basic As System.Windows.Forms.Button
+    Friend WithEvents bt_import As System.Windows.Forms.Button
+    Friend WithEvents bt_reshealt As System.Windows.Forms.Button
+    Friend WithEvents bt_notify As System.Windows.Forms.Button
+    Friend WithEvents bt_logout As System.Windows.Forms.Button
+End Class

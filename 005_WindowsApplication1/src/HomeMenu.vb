@@ -1,0 +1,35 @@
+''' <summary>
+''' The main menu after login. It hides while BasicForm, ImportForm or ResHealt is open; their back
+''' buttons show it again. Closing it closes the hidden LoginForm, which ends the program.
+''' </summary>
+Public Class HomeMenu
+
+    Private Sub bt_basic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_basic.Click
+        BasicForm.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub bt_import_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_import.Click
+        ImportForm.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub bt_reshealt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_reshealt.Click
+        ResHealt.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub bt_notify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_notify.Click
+        Notify_HPer.Show()
+    End Sub
+
+    Private Sub bt_logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_logout.Click
+        lbl_user.Text = ""
+        LoginForm.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub HomeMenu_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        LoginForm.Close()
+    End Sub
+End Class

@@ -1,0 +1,65 @@
+''' <summary>
+''' Gives a test class its own database: a new folder as DataDirectory, holding the schema script,
+''' so that the program's shared connection creates a fresh data file there.
+''' </summary>
+Public Class FreshDatabase
+    Public Sub New()
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "wa1-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "project1.sql"), Path.Combine(folder, "project1.sql"))
+        AccDb.cnn.Close()
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        AccDb.ConnectDb()
+    End Sub
+
+    ''' <summary>Runs one statement on the program's data file, its ? placeholders bound in order.</summary>
+    Public Shared Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & AccDb.cnn.DataFile)
+            connection.Open()
+            Using command As Mono.Data.Sqlite.SqliteCommand = connection.CreateCommand()
+                command.CommandText = sql
+                For Each value As Object In values
+                    command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = value})
+                Next
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Shared Function Rows(ByVal sql As String) As DataTable
+        Dim table As New DataTable
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & AccDb.cnn.DataFile)
+            connection.Open()
+            Using command As Mono.Data.Sqlite.SqliteCommand = connection.CreateCommand()
+                command.CommandText = sql
+                table.Load(command.ExecuteReader())
+            End Using
+        End Using
+        Return table
+    End Function
+End Class
+
+''' <summary>Answers every message box that an action shows and returns their texts in order.</summary>
+Public Module Dialogs
+    Public Function Answer(ByVal action As Action, Optional ByVal result As DialogResult = DialogResult.OK) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If form.GetType().Name = "MessageBoxForm" AndAlso form.Visible Then
+                        texts.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)))
+                        form.DialogResult = result
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return texts
+    End Function
+End Module
