@@ -121,8 +121,7 @@ Public Class BasicForm
         Call cleanDevi()
         Call fillDVType()
         Call setgrid_dv()
-        ' Assumes the grid already has at least four columns, which holds only when setgrid_dv
-        ' bound a non-empty mDevice result.
+        ' Sets the headers only when setgrid_dv bound a non-empty mDevice result.
         Call columgrid()
     End Sub
     '###############################################ปุ่มกลับไปเมนูหลัก#################################################
@@ -614,8 +613,9 @@ Public Class BasicForm
             End With
             MessageBox.Show("บันทึกข้อมูลอุปกรณ์สำเร็จ", "เพิ่มข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
             ' Empties the bound DataTable before reloading. If mDevice is now empty, setgrid_dv
-            ' keeps this source, so the grid shows no rows instead of the old ones.
-            DGV_Devi.DataSource.clear()
+            ' keeps this source, so the grid shows no rows instead of the old ones. Before the first
+            ' device the grid has no source yet.
+            If DGV_Devi.DataSource IsNot Nothing Then DGV_Devi.DataSource.clear()
             Call setgrid_dv()
             id_device.Text = ""
             name_devi.Text = ""
@@ -759,7 +759,9 @@ Public Class BasicForm
     End Sub
     '#########################################################################################################################
     Public Sub columgrid()
-        ' Runs after setgrid_dv at load, so these headers replace any set there.
+        ' Runs after setgrid_dv at load, so these headers replace any set there. An empty mDevice
+        ' leaves the grid unbound with no columns, and this exit avoids an index-out-of-range error.
+        If DGV_Devi.Columns.Count < 4 Then Exit Sub
         Me.DGV_Devi.Columns(0).HeaderText = "รหัสประจำอุปกรณ์"
         Me.DGV_Devi.Columns(1).HeaderText = "ชื่ออุปกรณ์"
         Me.DGV_Devi.Columns(2).HeaderText = "ประเภทอุปกรณ์"

@@ -21,9 +21,6 @@ End Class
 Public Class Griditem
     Inherits System.Windows.Forms.Form
 End Class
-Public Class Per_office
-    Inherits System.Windows.Forms.Form
-End Class
 Public Class rersume
     Inherits System.Windows.Forms.Form
 End Class

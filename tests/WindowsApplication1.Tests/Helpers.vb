@@ -63,3 +63,15 @@ Public Module Dialogs
         Return texts
     End Function
 End Module
+
+Public Module Grids
+    ''' <summary>Clicks a cell of a grid as a user would, raising its CellContentClick.</summary>
+    Public Sub ClickCell(ByVal grid As DataGridView, ByVal row As Integer, Optional ByVal column As Integer = 0)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, New Object() {New DataGridViewCellEventArgs(column, row)})
+    End Sub
+
+    ''' <summary>The values of one column of a grid, row by row.</summary>
+    Public Function Column(ByVal grid As DataGridView, ByVal index As Integer) As List(Of String)
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells(index).Value.ToString())).ToList()
+    End Function
+End Module
