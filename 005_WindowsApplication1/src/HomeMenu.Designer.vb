@@ -25,6 +25,7 @@ Partial Class HomeMenu
         Me.bt_basic = New System.Windows.Forms.Button()
         Me.bt_import = New System.Windows.Forms.Button()
         Me.bt_reshealt = New System.Windows.Forms.Button()
+        Me.bt_healt = New System.Windows.Forms.Button()
         Me.bt_notify = New System.Windows.Forms.Button()
         Me.bt_logout = New System.Windows.Forms.Button()
         Me.FlowLayoutPanel1.SuspendLayout()
@@ -48,6 +49,7 @@ Partial Class HomeMenu
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_basic)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_import)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_reshealt)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_healt)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_notify)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_logout)
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
@@ -75,6 +77,13 @@ Partial Class HomeMenu
         Me.bt_reshealt.Size = New System.Drawing.Size(260, 32)
         Me.bt_reshealt.Text = "การจัดการข้อมูลร้านอาหาร"
         Me.bt_reshealt.UseVisualStyleBackColor = True
+        '
+        'bt_healt
+        '
+        Me.bt_healt.Name = "bt_healt"
+        Me.bt_healt.Size = New System.Drawing.Size(260, 32)
+        Me.bt_healt.Text = "บันทึกข้อมูลสุขภาพบุคคล"
+        Me.bt_healt.UseVisualStyleBackColor = True
         '
         'bt_notify
         '
@@ -112,6 +121,7 @@ Partial Class HomeMenu
     Friend WithEvents bt_basic As System.Windows.Forms.Button
     Friend WithEvents bt_import As System.Windows.Forms.Button
     Friend WithEvents bt_reshealt As System.Windows.Forms.Button
+    Friend WithEvents bt_healt As System.Windows.Forms.Button
     Friend WithEvents bt_notify As System.Windows.Forms.Button
     Friend WithEvents bt_logout As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The main menu after login. It hides while BasicForm, ImportForm or ResHealt is open; their back
-''' buttons show it again. Closing it closes the hidden LoginForm, which ends the program.
+''' The main menu after login. It hides while BasicForm, ImportForm, ResHealt or HealtForm is open;
+''' their back buttons show it again. Closing it closes the hidden LoginForm, which ends the program.
 ''' </summary>
 Public Class HomeMenu
 
@@ -16,6 +16,11 @@ Public Class HomeMenu
 
     Private Sub bt_reshealt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_reshealt.Click
         ResHealt.Show()
+        Me.Hide()
+    End Sub
+
+    Private Sub bt_healt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_healt.Click
+        HealtForm.Show()
         Me.Hide()
     End Sub
 

@@ -111,9 +111,11 @@ Public Class Notify_HPer
     End Sub
     ''' <summary>
     ''' Indexes follow the column order returned by Select * from mHealt, so changing that table's
-    ''' column order shifts these headers.
+    ''' column order shifts these headers. While setgrid left the grid unbound there are no columns
+    ''' to head.
     ''' </summary>
     Sub columgrid()
+        If DataGridView1.Columns.Count < 11 Then Exit Sub
         DataGridView1.Columns(0).HeaderText = "เลขที่ประวัติ"
         DataGridView1.Columns(1).HeaderText = "วันที่ตรวจ"
         DataGridView1.Columns(2).HeaderText = "เลขประจำตัว"

@@ -22,6 +22,7 @@ CREATE TABLE Logout_History (No_Logout INTEGER PRIMARY KEY, Username TEXT, Date_
 
 INSERT INTO RunEx_Device VALUES ('IMP', 0);
 INSERT INTO RunEx_Device VALUES ('RHR', 0);
+INSERT INTO RunEx_Device VALUES ('HLT', 0);
 INSERT INTO Type_Dv VALUES ('1', 'เครื่องมือปฐมพยาบาล');
 INSERT INTO Type_Dv VALUES ('2', 'เครื่องมือตรวจ');
 INSERT INTO Type_Dv VALUES ('3', 'ยารักษา');

@@ -11,9 +11,7 @@ Public Class BasicFormTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            form.Close()
-        Next
+        DisposeForms()
     End Sub
 
     Private Sub Resident(ByVal id As String, ByVal name As String, ByVal born As Date)

@@ -75,3 +75,17 @@ Public Module Grids
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells(index).Value.ToString())).ToList()
     End Function
 End Module
+
+Public Module Windows
+    ''' <summary>
+    ''' Disposes every default form instance, shown or not, so that the next test gets new ones;
+    ''' forms filled by another form's code (HealtForm from GridBasicPP) would otherwise keep values.
+    ''' </summary>
+    Public Sub DisposeForms()
+        Dim forms As Object = WindowsApplication1.My.MyProject.Forms
+        For Each field As Reflection.FieldInfo In forms.GetType().GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim form As Form = TryCast(field.GetValue(forms), Form)
+            If form IsNot Nothing Then form.Dispose()
+        Next
+    End Sub
+End Module

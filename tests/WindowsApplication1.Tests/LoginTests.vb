@@ -1,5 +1,5 @@
 Public Class LoginTests
-    Implements IClassFixture(Of FreshDatabase)
+    Implements IClassFixture(Of FreshDatabase), IDisposable
 
     Private ReadOnly Forms As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
 
@@ -7,6 +7,10 @@ Public Class LoginTests
         FreshDatabase.Execute("delete from user_login")
         FreshDatabase.Execute("insert into user_login values (?, ?)", "somchai", "pass1")
         Forms.LoginForm.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        DisposeForms()
     End Sub
 
     <Fact>
