@@ -3,12 +3,3 @@
 Public Class GridHealtRes
     Inherits System.Windows.Forms.Form
 End Class
-Public Class GridImport
-    Inherits System.Windows.Forms.Form
-End Class
-Public Class GridExport
-    Inherits System.Windows.Forms.Form
-End Class
-Public Class Griditem
-    Inherits System.Windows.Forms.Form
-End Class

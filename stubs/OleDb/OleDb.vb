@@ -213,8 +213,17 @@ Namespace Global.System.Data.OleDb
         Public Overrides Sub Close()
             inner.Close()
         End Sub
+        ''' <summary>
+        ''' Without key information, as OleDb's reader gives it unless asked for keys, so that
+        ''' DataTable.Load keeps every row of a join instead of merging rows by a table's key.
+        ''' </summary>
         Public Overrides Function GetSchemaTable() As DataTable
-            Return inner.GetSchemaTable()
+            Dim schema As DataTable = inner.GetSchemaTable()
+            For Each row As DataRow In schema.Rows
+                row("IsKey") = False
+                row("IsUnique") = False
+            Next
+            Return schema
         End Function
         Public Overrides Function Read() As Boolean
             Return inner.Read()
