@@ -27,6 +27,12 @@ Partial Class HomeMenu
         Me.bt_reshealt = New System.Windows.Forms.Button()
         Me.bt_healt = New System.Windows.Forms.Button()
         Me.bt_notify = New System.Windows.Forms.Button()
+        Me.bt_rpper = New System.Windows.Forms.Button()
+        Me.bt_rpres = New System.Windows.Forms.Button()
+        Me.bt_rpoff = New System.Windows.Forms.Button()
+        Me.bt_rpdv = New System.Windows.Forms.Button()
+        Me.bt_rphper = New System.Windows.Forms.Button()
+        Me.bt_rphres = New System.Windows.Forms.Button()
         Me.bt_logout = New System.Windows.Forms.Button()
         Me.FlowLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
@@ -51,11 +57,17 @@ Partial Class HomeMenu
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_reshealt)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_healt)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_notify)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rpper)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rpres)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rpoff)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rpdv)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rphper)
+        Me.FlowLayoutPanel1.Controls.Add(Me.bt_rphres)
         Me.FlowLayoutPanel1.Controls.Add(Me.bt_logout)
         Me.FlowLayoutPanel1.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel1.Location = New System.Drawing.Point(20, 50)
         Me.FlowLayoutPanel1.Name = "FlowLayoutPanel1"
-        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(560, 400)
+        Me.FlowLayoutPanel1.Size = New System.Drawing.Size(560, 520)
         '
         'bt_basic
         '
@@ -92,6 +104,48 @@ Partial Class HomeMenu
         Me.bt_notify.Text = "แจ้งเตือนสุขภาพบุคคล"
         Me.bt_notify.UseVisualStyleBackColor = True
         '
+        'bt_rpper
+        '
+        Me.bt_rpper.Name = "bt_rpper"
+        Me.bt_rpper.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rpper.Text = "รายงานข้อมูลบุคคล"
+        Me.bt_rpper.UseVisualStyleBackColor = True
+        '
+        'bt_rpres
+        '
+        Me.bt_rpres.Name = "bt_rpres"
+        Me.bt_rpres.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rpres.Text = "รายงานข้อมูลร้านอาหาร"
+        Me.bt_rpres.UseVisualStyleBackColor = True
+        '
+        'bt_rpoff
+        '
+        Me.bt_rpoff.Name = "bt_rpoff"
+        Me.bt_rpoff.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rpoff.Text = "รายงานข้อมูลอาสาสมัคร อสม."
+        Me.bt_rpoff.UseVisualStyleBackColor = True
+        '
+        'bt_rpdv
+        '
+        Me.bt_rpdv.Name = "bt_rpdv"
+        Me.bt_rpdv.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rpdv.Text = "รายงานข้อมูลอุปกรณ์"
+        Me.bt_rpdv.UseVisualStyleBackColor = True
+        '
+        'bt_rphper
+        '
+        Me.bt_rphper.Name = "bt_rphper"
+        Me.bt_rphper.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rphper.Text = "รายงานข้อมูลสุขภาพบุคคล"
+        Me.bt_rphper.UseVisualStyleBackColor = True
+        '
+        'bt_rphres
+        '
+        Me.bt_rphres.Name = "bt_rphres"
+        Me.bt_rphres.Size = New System.Drawing.Size(260, 32)
+        Me.bt_rphres.Text = "รายงานข้อมูลสุขอนามัยร้านอาหาร"
+        Me.bt_rphres.UseVisualStyleBackColor = True
+        '
         'bt_logout
         '
         Me.bt_logout.Name = "bt_logout"
@@ -103,7 +157,7 @@ Partial Class HomeMenu
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(600, 470)
+        Me.ClientSize = New System.Drawing.Size(600, 590)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lbl_user)
         Me.Controls.Add(Me.FlowLayoutPanel1)
@@ -123,5 +177,11 @@ Partial Class HomeMenu
     Friend WithEvents bt_reshealt As System.Windows.Forms.Button
     Friend WithEvents bt_healt As System.Windows.Forms.Button
     Friend WithEvents bt_notify As System.Windows.Forms.Button
+    Friend WithEvents bt_rpper As System.Windows.Forms.Button
+    Friend WithEvents bt_rpres As System.Windows.Forms.Button
+    Friend WithEvents bt_rpoff As System.Windows.Forms.Button
+    Friend WithEvents bt_rpdv As System.Windows.Forms.Button
+    Friend WithEvents bt_rphper As System.Windows.Forms.Button
+    Friend WithEvents bt_rphres As System.Windows.Forms.Button
     Friend WithEvents bt_logout As System.Windows.Forms.Button
 End Class

@@ -28,6 +28,30 @@ Public Class HomeMenu
         Notify_HPer.Show()
     End Sub
 
+    Private Sub bt_rpper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rpper.Click
+        RePer.Show()
+    End Sub
+
+    Private Sub bt_rpres_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rpres.Click
+        RpRes.Show()
+    End Sub
+
+    Private Sub bt_rpoff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rpoff.Click
+        rpoff.Show()
+    End Sub
+
+    Private Sub bt_rpdv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rpdv.Click
+        RpDv.Show()
+    End Sub
+
+    Private Sub bt_rphper_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rphper.Click
+        RpH_Per.Show()
+    End Sub
+
+    Private Sub bt_rphres_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_rphres.Click
+        RpH_res.Show()
+    End Sub
+
     Private Sub bt_logout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_logout.Click
         lbl_user.Text = ""
         LoginForm.Show()

@@ -107,9 +107,18 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
+        ''' <summary>Access joins strings with &amp;, which SQLite writes ||; quoted text is left as it is.</summary>
+        Private Shared Function ToSqlite(ByVal sql As String) As String
+            Dim parts() As String = sql.Split("'"c)
+            For i As Integer = 0 To parts.Length - 1 Step 2
+                parts(i) = parts(i).Replace("&", "||")
+            Next
+            Return String.Join("'", parts)
+        End Function
+
         Private Function Prepare() As Global.Mono.Data.Sqlite.SqliteCommand
             Dim command As Global.Mono.Data.Sqlite.SqliteCommand = Connection.CreateSqliteCommand()
-            command.CommandText = CommandText
+            command.CommandText = ToSqlite(CommandText)
             For Each parameter As OleDbParameter In Parameters
                 Dim value As Object = parameter.Value
                 If value Is Nothing Then value = DBNull.Value

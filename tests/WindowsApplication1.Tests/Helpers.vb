@@ -89,3 +89,11 @@ Public Module Windows
         Next
     End Sub
 End Module
+
+Public Module Reports
+    ''' <summary>The values of one field, row by row, that a report viewer shows.</summary>
+    Public Function ReportColumn(ByVal viewer As Control, ByVal field As String) As List(Of String)
+        Dim grid As DataGridView = viewer.Controls.OfType(Of DataGridView)().Single()
+        Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(row) row(field).ToString()).ToList()
+    End Function
+End Module
