@@ -26,6 +26,12 @@ Public Class LoginTests
         Forms.HomeMenu.bt_logout.PerformClick()
         Assert.False(Forms.HomeMenu.Visible)
         Assert.True(Forms.LoginForm.Visible)
+
+        ' Closing HomeMenu closes the main form, which ends the program.
+        Dim login As Form = Forms.LoginForm
+        Forms.HomeMenu.Show()
+        Forms.HomeMenu.Close()
+        Assert.True(login.IsDisposed)
     End Sub
 
     <Fact>
