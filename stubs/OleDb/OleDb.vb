@@ -6,13 +6,8 @@
 Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
-        Implements Global.System.IDisposable
-
         Private inner As Global.Mono.Data.Sqlite.SqliteConnection
         Public Property ConnectionString As String
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal connectionString As String)
             Me.ConnectionString = connectionString
@@ -58,10 +53,6 @@ Namespace Global.System.Data.OleDb
             inner = Nothing
         End Sub
 
-        Public Sub Dispose() Implements Global.System.IDisposable.Dispose
-            Close()
-        End Sub
-
         Friend Function CreateSqliteCommand() As Global.Mono.Data.Sqlite.SqliteCommand
             Return inner.CreateCommand()
         End Function
@@ -70,9 +61,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbParameter
         Public Property ParameterName As String
         Public Property Value As Object
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(ByVal name As String, ByVal value As Object)
             ParameterName = name
@@ -92,8 +80,6 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbCommand
-        Implements Global.System.IDisposable
-
         Public Property CommandText As String
         Public Property CommandType As CommandType = CommandType.Text
         Public Property Connection As OleDbConnection
@@ -136,15 +122,6 @@ Namespace Global.System.Data.OleDb
                 Return command.ExecuteNonQuery()
             End Using
         End Function
-
-        Public Function ExecuteScalar() As Object
-            Using command As Global.Mono.Data.Sqlite.SqliteCommand = Prepare()
-                Return command.ExecuteScalar()
-            End Using
-        End Function
-
-        Public Sub Dispose() Implements Global.System.IDisposable.Dispose
-        End Sub
     End Class
 
     Public Class OleDbDataAdapter
