@@ -178,7 +178,8 @@ Public Class BasicForm
     '###############################อายุ++++#########################################################################
     Public Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dayp_born.ValueChanged
         'สร้างตัวแปรเก็บค่าวันเกิด
-        Dim datebirth As New Date(Date.Today.Year, dayp_born.Value.Month, dayp_born.Value.Day)
+        ' A 29 February birthday falls on 1 March in a year without that day.
+        Dim datebirth As Date = New Date(Date.Today.Year, dayp_born.Value.Month, 1).AddDays(dayp_born.Value.Day - 1)
 
         'ตัวแปรเก็บค่าอายุ
         Dim Age_Year As Integer = Date.Today.Year - dayp_born.Value.Year
@@ -194,6 +195,11 @@ Public Class BasicForm
             Age_Year -= 1
             Age_Month += 12
 
+        End If
+        'ถ้าวันในเดือนนี้ยังมาไม่ถึงวันเกิด ให้ลดเดือนลง 1 แล้วนับวันจากวันครบเดือนล่าสุด
+        If (Age_Day < 0) Then
+            Age_Month -= 1
+            Age_Day = (Date.Today - dayp_born.Value.Date.AddMonths(Age_Year * 12 + Age_Month)).Days
         End If
 
         'เอาค่าที่ได้ โชว์ใน label

@@ -93,7 +93,8 @@ Public Class Per_office
 
     '###############################อายุ++++#########################################################################
     Public Sub dayp_born_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dayp_born.ValueChanged
-        Dim datebirth As New Date(Date.Today.Year, dayp_born.Value.Month, dayp_born.Value.Day)
+        ' A 29 February birthday falls on 1 March in a year without that day.
+        Dim datebirth As Date = New Date(Date.Today.Year, dayp_born.Value.Month, 1).AddDays(dayp_born.Value.Day - 1)
         Dim Age_Year As Integer = Date.Today.Year - dayp_born.Value.Year
         Dim Age_Month As Integer = Date.Today.Month - dayp_born.Value.Month
         Dim Age_Day As Integer = Date.Today.Day - dayp_born.Value.Day
@@ -102,6 +103,11 @@ Public Class Per_office
         If (datebirth > Date.Today) Then
             Age_Year -= 1
             Age_Month += 12
+        End If
+        'ถ้าวันในเดือนนี้ยังมาไม่ถึงวันเกิด ให้ลดเดือนลง 1 แล้วนับวันจากวันครบเดือนล่าสุด
+        If (Age_Day < 0) Then
+            Age_Month -= 1
+            Age_Day = (Date.Today - dayp_born.Value.Date.AddMonths(Age_Year * 12 + Age_Month)).Days
         End If
 
         lbl_old.Text = String.Format("อายุ {0} ปี {1} เดือน {2} วัน", Age_Year.ToString(), Age_Month.ToString(), Age_Day.ToString())

@@ -67,6 +67,26 @@ Public Class BasicFormTests
     End Sub
 
     <Fact>
+    Public Sub AgeIsWholeYearsMonthsAndDaysUpToToday()
+        Forms.BasicForm.Show()
+        Forms.BasicForm.Bt_off.PerformClick()
+        Dim births As New List(Of Date)(Enumerable.Range(0, 40).Select(Function(days) Date.Today.AddYears(-30).AddDays(-days)))
+        births.Add(New Date(2020, 2, 29))
+        For Each born As Date In births
+            For Each form As Form In New Form() {Forms.BasicForm, Forms.Per_office}
+                Dim picker As DateTimePicker = form.Controls.Find("dayp_born", True).Single()
+                picker.Value = born
+                Dim parts() As String = form.Controls.Find("lbl_old", True).Single().Text.Split(" "c)
+                Dim months As Integer = CInt(parts(1)) * 12 + CInt(parts(3))
+                Assert.InRange(CInt(parts(3)), 0, 11)
+                Assert.InRange(CInt(parts(5)), 0, 30)
+                Assert.Equal(Date.Today, born.AddMonths(months).AddDays(CInt(parts(5))))
+                Assert.True(born.AddMonths(months + 1) > Date.Today, born.ToString())
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub RestaurantsAreSavedFoundEditedAndDeleted()
         Forms.BasicForm.Show()
         With Forms.BasicForm
