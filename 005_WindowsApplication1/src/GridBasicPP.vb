@@ -51,13 +51,14 @@ Public Class GridBasicPP
         ' RowIndex is -1 for a header click, which has no person to copy.
         If e.RowIndex >= 0 Then
             ' Cell indices follow the column order labelled in columgrid.
-            BasicForm.txt_idper.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value
-            HealtForm.lb_idper.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value
-            BasicForm.txt_fname.Text = DataGridView1.Rows(e.RowIndex).Cells(1).Value
-            BasicForm.txt_lname.Text = DataGridView1.Rows(e.RowIndex).Cells(2).Value
-            HealtForm.lbf_name.Text = DataGridView1.Rows(e.RowIndex).Cells(1).Value
-            HealtForm.lbl_name.Text = DataGridView1.Rows(e.RowIndex).Cells(2).Value
-            sex = DataGridView1.Rows(e.RowIndex).Cells(3).Value
+            ' & "" turns an empty field, which the table gives as DBNull, into empty text.
+            BasicForm.txt_idper.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value & ""
+            HealtForm.lb_idper.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value & ""
+            BasicForm.txt_fname.Text = DataGridView1.Rows(e.RowIndex).Cells(1).Value & ""
+            BasicForm.txt_lname.Text = DataGridView1.Rows(e.RowIndex).Cells(2).Value & ""
+            HealtForm.lbf_name.Text = DataGridView1.Rows(e.RowIndex).Cells(1).Value & ""
+            HealtForm.lbl_name.Text = DataGridView1.Rows(e.RowIndex).Cells(2).Value & ""
+            sex = DataGridView1.Rows(e.RowIndex).Cells(3).Value & ""
             ' Only these two exact values select a button; any other value leaves the previous
             ' selection unchanged.
             If sex = "ชาย" Then
@@ -66,17 +67,17 @@ Public Class GridBasicPP
             If sex = "หญิง" Then
                 BasicForm.RBsex2.PerformClick()
             End If
-            BasicForm.lbl_old.Text = DataGridView1.Rows(e.RowIndex).Cells(5).Value
-            BasicForm.stat1.Text = DataGridView1.Rows(e.RowIndex).Cells(6).Value
-            BasicForm.tele_num.Text = DataGridView1.Rows(e.RowIndex).Cells(7).Value
-            BasicForm.txtHo.Text = DataGridView1.Rows(e.RowIndex).Cells(8).Value
-            BasicForm.txtsw.Text = DataGridView1.Rows(e.RowIndex).Cells(9).Value
-            BasicForm.txtalley.Text = DataGridView1.Rows(e.RowIndex).Cells(10).Value
-            BasicForm.txtRo.Text = DataGridView1.Rows(e.RowIndex).Cells(11).Value
-            BasicForm.txtdis.Text = DataGridView1.Rows(e.RowIndex).Cells(12).Value
-            BasicForm.txtcou.Text = DataGridView1.Rows(e.RowIndex).Cells(13).Value
-            BasicForm.txtprov.Text = DataGridView1.Rows(e.RowIndex).Cells(14).Value
-            BasicForm.txtPost.Text = DataGridView1.Rows(e.RowIndex).Cells(15).Value
+            BasicForm.lbl_old.Text = DataGridView1.Rows(e.RowIndex).Cells(5).Value & ""
+            BasicForm.stat1.Text = DataGridView1.Rows(e.RowIndex).Cells(6).Value & ""
+            BasicForm.tele_num.Text = DataGridView1.Rows(e.RowIndex).Cells(7).Value & ""
+            BasicForm.txtHo.Text = DataGridView1.Rows(e.RowIndex).Cells(8).Value & ""
+            BasicForm.txtsw.Text = DataGridView1.Rows(e.RowIndex).Cells(9).Value & ""
+            BasicForm.txtalley.Text = DataGridView1.Rows(e.RowIndex).Cells(10).Value & ""
+            BasicForm.txtRo.Text = DataGridView1.Rows(e.RowIndex).Cells(11).Value & ""
+            BasicForm.txtdis.Text = DataGridView1.Rows(e.RowIndex).Cells(12).Value & ""
+            BasicForm.txtcou.Text = DataGridView1.Rows(e.RowIndex).Cells(13).Value & ""
+            BasicForm.txtprov.Text = DataGridView1.Rows(e.RowIndex).Cells(14).Value & ""
+            BasicForm.txtPost.Text = DataGridView1.Rows(e.RowIndex).Cells(15).Value & ""
         End If
     End Sub
 

@@ -66,26 +66,27 @@ Public Class GridRes
         ' A header click gives RowIndex -1 and is ignored.
         If e.RowIndex >= 0 Then
             'Next we will add row values to some textboxes for alteration
-            BasicForm.txtIdRes.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(0).Value
-            BasicForm.TextBox1.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(1).Value
-            BasicForm.TextBox2.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(2).Value
-            BasicForm.txtNameRes.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(3).Value
+            ' & "" turns an empty field, which the table gives as DBNull, into empty text.
+            BasicForm.txtIdRes.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(0).Value & ""
+            BasicForm.TextBox1.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(1).Value & ""
+            BasicForm.TextBox2.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(2).Value & ""
+            BasicForm.txtNameRes.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(3).Value & ""
 
-            BasicForm.Tele_Res.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(4).Value
-            BasicForm.Res_Num.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(5).Value
-            BasicForm.Res_sw.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(6).Value
-            BasicForm.Res_alley.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(7).Value
-            BasicForm.Res_Road.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(8).Value
-            BasicForm.Res_dis.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(9).Value
+            BasicForm.Tele_Res.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(4).Value & ""
+            BasicForm.Res_Num.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(5).Value & ""
+            BasicForm.Res_sw.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(6).Value & ""
+            BasicForm.Res_alley.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(7).Value & ""
+            BasicForm.Res_Road.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(8).Value & ""
+            BasicForm.Res_dis.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(9).Value & ""
 
-            BasicForm.Res_cou.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(10).Value
-            BasicForm.Res_Pro.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(11).Value
-            BasicForm.Res_Post.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(12).Value
+            BasicForm.Res_cou.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(10).Value & ""
+            BasicForm.Res_Pro.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(11).Value & ""
+            BasicForm.Res_Post.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(12).Value & ""
 
-            ResHealt.lbl_idR.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(0).Value
-            ResHealt.Label11.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(1).Value
-            ResHealt.Label13.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(2).Value
-            ResHealt.lbl_nres.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(3).Value
+            ResHealt.lbl_idR.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(0).Value & ""
+            ResHealt.Label11.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(1).Value & ""
+            ResHealt.Label13.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(2).Value & ""
+            ResHealt.lbl_nres.Text = DataGridView1.Rows.Item(e.RowIndex).Cells(3).Value & ""
 
         End If
     End Sub

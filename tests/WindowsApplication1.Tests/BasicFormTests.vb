@@ -159,7 +159,7 @@ Public Class BasicFormTests
 
     <Fact>
     Public Sub GridBasicPPRowClickFillsBasicFormAndHealtForm()
-        Const Row As String = "insert into mPersonal values (?, ?, ?, ?, '', 'อายุ 30 ปี', '', '', '', '', '', '', '', '', ?, '')"
+        Const Row As String = "insert into mPersonal values (?, ?, ?, ?, '', 'อายุ 30 ปี', '', '', '', '', NULL, NULL, '', '', ?, '')"
         FreshDatabase.Execute(Row, "P1", "อรุณ", "แสง", "ชาย", "ตาก")
         FreshDatabase.Execute(Row, "P2", "จันทร์", "ดวง", "หญิง", "แพร่")
         Forms.BasicForm.Show()
@@ -171,6 +171,7 @@ Public Class BasicFormTests
         Assert.Equal("P2", Forms.BasicForm.txt_idper.Text)
         Assert.True(Forms.BasicForm.RBsex2.Checked)
         Assert.Equal("แพร่", Forms.BasicForm.txtprov.Text)
+        Assert.Equal("", Forms.BasicForm.txtalley.Text)
         Assert.Equal("P2", Forms.HealtForm.lb_idper.Text)
         Assert.Equal("จันทร์", Forms.HealtForm.lbf_name.Text)
         Assert.Equal("ดวง", Forms.HealtForm.lbl_name.Text)
@@ -178,7 +179,7 @@ Public Class BasicFormTests
 
     <Fact>
     Public Sub GridResRowClickFillsBasicFormAndResHealt()
-        Const Row As String = "insert into mRestaurant values (?, ?, ?, ?, '', '', '', '', '', '', '', '', ?)"
+        Const Row As String = "insert into mRestaurant values (?, ?, ?, ?, '', '', NULL, NULL, '', '', '', '', ?)"
         FreshDatabase.Execute(Row, "R1", "ก", "ข", "ร้านหนึ่ง", "50000")
         FreshDatabase.Execute(Row, "R2", "ค", "ง", "ร้านสอง", "52000")
         Forms.BasicForm.Show()
@@ -188,6 +189,7 @@ Public Class BasicFormTests
         Assert.Equal("R1", Forms.BasicForm.txtIdRes.Text)
         Assert.Equal("ร้านหนึ่ง", Forms.BasicForm.txtNameRes.Text)
         Assert.Equal("50000", Forms.BasicForm.Res_Post.Text)
+        Assert.Equal("", Forms.BasicForm.Res_alley.Text)
         Assert.Equal("R1", Forms.ResHealt.lbl_idR.Text)
         Assert.Equal("ก", Forms.ResHealt.Label11.Text)
         Assert.Equal("ข", Forms.ResHealt.Label13.Text)
