@@ -203,7 +203,7 @@ Public Class ResHealt
                 .Connection = cnn
                 .Parameters.Clear()
                 .Parameters.AddWithValue("@resH_id", lbl_no.Text)
-                .Parameters.AddWithValue("@off_id", ComboBox1.Text)
+                .Parameters.AddWithValue("@off_id", ComboBox1.SelectedValue)
                 .Parameters.AddWithValue("@dateH", CStr(dtime_hres.Value))
                 .ExecuteNonQuery()
             End With

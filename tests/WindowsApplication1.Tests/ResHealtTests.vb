@@ -50,7 +50,7 @@ Public Class ResHealtTests
             Assert.Equal("", .lbl_idR.Text)
             Assert.Equal(0, .lv_resH.Items.Count)
         End With
-        Assert.Equal({"1", "อาสาสอง"}, FreshDatabase.Rows("select resH_id, off_id from off_res").Rows(0).ItemArray.Take(2).Select(Function(value) value.ToString()))
+        Assert.Equal({"1", "V2"}, FreshDatabase.Rows("select resH_id, off_id from off_res").Rows(0).ItemArray.Take(2).Select(Function(value) value.ToString()))
         Assert.Equal("R1", FreshDatabase.Rows("select ID_Res from Res_Healt where H_Res_ID = '1'").Rows(0)(0))
         Assert.Equal({"1 1 สารฟอกขาว 2", "1 2 สารบอแรกซ์ 5"}, FreshDatabase.Rows("select H_Res_ID || ' ' || No_Res || ' ' || Degree_Type || ' ' || Degree from H_Res_Detail order by No_Res").Rows.Cast(Of DataRow)().Select(Function(row) row(0).ToString()))
 
