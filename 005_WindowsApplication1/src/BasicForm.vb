@@ -654,7 +654,7 @@ Public Class BasicForm
             If (dr.HasRows) Then
                 id_device.Text = dr.Item("ID_Device").ToString
                 name_devi.Text = dr.Item("D_Name").ToString
-                type_de.Text = dr.Item("D_Type_No").ToString
+                type_de.SelectedValue = dr.Item("D_Type_No").ToString
                 qty_de.Text = dr.Item("Qty").ToString
             Else
                 MessageBox.Show("ไม่พบข้อมูล")
@@ -678,7 +678,7 @@ Public Class BasicForm
             If (dr.HasRows) Then
                 id_device.Text = dr.Item("ID_Device").ToString
                 name_devi.Text = dr.Item("D_Name").ToString
-                type_de.Text = dr.Item("D_Type_No").ToString
+                type_de.SelectedValue = dr.Item("D_Type_No").ToString
                 qty_de.Text = dr.Item("Qty").ToString
             Else
                 MessageBox.Show("ไม่พบข้อมูล")
@@ -760,7 +760,7 @@ Public Class BasicForm
         ' Cell positions follow the mDevice column order: ID, name, type number, quantity.
         Me.id_device.Text = Me.DGV_Devi.Rows(e.RowIndex).Cells(0).Value
         Me.name_devi.Text = Me.DGV_Devi.Rows(e.RowIndex).Cells(1).Value
-        Me.type_de.Text = Me.DGV_Devi.Rows(e.RowIndex).Cells(2).Value
+        Me.type_de.SelectedValue = Me.DGV_Devi.Rows(e.RowIndex).Cells(2).Value
         Me.qty_de.Text = Me.DGV_Devi.Rows(e.RowIndex).Cells(3).Value
     End Sub
     '#########################################################################################################################

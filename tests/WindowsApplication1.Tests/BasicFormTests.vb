@@ -140,6 +140,7 @@ Public Class BasicFormTests
 
             ClickCell(.DGV_Devi, 1)
             Assert.Equal("ผ้าพันแผล D2", .name_devi.Text)
+            Assert.Equal("3", .type_de.SelectedValue)
             .qty_de.Text = "9"
             .type_de.SelectedIndex = 0
             Answer(Sub() .edit_heat.PerformClick())
@@ -149,6 +150,7 @@ Public Class BasicFormTests
             .txtHsea.Text = "ผ้าพันแผล D1"
             Answer(Sub() .btnHeart.PerformClick())
             Assert.Equal("D1", .id_device.Text)
+            Assert.Equal("3", .type_de.SelectedValue)
             Answer(Sub() .del_heat.PerformClick(), DialogResult.Yes)
             Assert.Equal({"D2"}, Column(.DGV_Devi, 0))
             .CbHeart.Text = "รหัสประจำอุปกรณ์"
