@@ -450,10 +450,10 @@ Public Class BasicForm
                 .Parameters.AddWithValue("@ID_Per", txt_idper.Text)
                 .ExecuteNonQuery()
             End With
-        End If
 
-        MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Call cleanPer()
+            MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Call cleanPer()
+        End If
     End Sub
     '######################################################################################################################################
 
@@ -553,10 +553,10 @@ Public Class BasicForm
                 .Parameters.AddWithValue("@ID_Res", txtIdRes.Text)
                 .ExecuteNonQuery()
             End With
-        End If
 
-        MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Call cleanRes()
+            MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Call cleanRes()
+        End If
     End Sub
     '#############################################################################################################################
 
@@ -707,16 +707,16 @@ Public Class BasicForm
                 .Parameters.AddWithValue("@ID_Device", id_device.Text)
                 .ExecuteNonQuery()
             End With
-        End If
 
-        MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        DGV_Devi.DataSource.clear()
-        Call setgrid_dv()
-        id_device.Text = ""
-        name_devi.Text = ""
-        type_de.Text = ""
-        Call fillDVType()
-        qty_de.Text = ""
+            MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            DGV_Devi.DataSource.clear()
+            Call setgrid_dv()
+            id_device.Text = ""
+            name_devi.Text = ""
+            type_de.Text = ""
+            Call fillDVType()
+            qty_de.Text = ""
+        End If
     End Sub
     '############################################################################################################################
 

@@ -221,11 +221,11 @@ Public Class Per_office
                 .Parameters.AddWithValue("@ID_off", txt_idoff.Text)
                 .ExecuteNonQuery()
             End With
-        End If
 
-        MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Call cleanOff()
-        Call refreshgrid()
+            MessageBox.Show("ลบข้อมูลแล้ว", "ลบข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Call cleanOff()
+            Call refreshgrid()
+        End If
     End Sub
     '######################################################################################################################################
 
