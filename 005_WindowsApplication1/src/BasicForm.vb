@@ -89,6 +89,8 @@ Public Class BasicForm
             If (dr.HasRows) Then
                 dt.Load(dr)
                 Me.DGV_Devi.DataSource = dt
+                ' A new source brings new columns with the field names as headers.
+                Call columgrid()
             End If
             dr.Close()
         End With
@@ -765,7 +767,7 @@ Public Class BasicForm
     End Sub
     '#########################################################################################################################
     Public Sub columgrid()
-        ' Runs after setgrid_dv at load, so these headers replace any set there. An empty mDevice
+        ' Runs after each binding in setgrid_dv, so these headers replace any set there. An empty mDevice
         ' leaves the grid unbound with no columns, and this exit avoids an index-out-of-range error.
         If DGV_Devi.Columns.Count < 4 Then Exit Sub
         Me.DGV_Devi.Columns(0).HeaderText = "รหัสประจำอุปกรณ์"

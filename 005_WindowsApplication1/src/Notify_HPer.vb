@@ -148,5 +148,7 @@ Public Class Notify_HPer
         If ComboBox1.Text = "โรคประจำตัว" Then setgrid03()
         If ComboBox1.Text = "ความดัน" Then setgrid01()
         If ComboBox1.Text = "ปริมาณน้ำตาลในเลือด" Then setgrid02()
+        ' The new table brings new columns, which need their headers again.
+        Call columgrid()
     End Sub
 End Class
