@@ -171,14 +171,14 @@ Public Class BasicForm
         GridExport.Show()
     End Sub
 
-    Private Sub Button20_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_off.Click
+    Private Sub Bt_off_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_off.Click
         Per_office.Show()
     End Sub
     '#################################################################################################################
 
 
     '###############################อายุ++++#########################################################################
-    Public Sub DateTimePicker1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dayp_born.ValueChanged
+    Public Sub dayp_born_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dayp_born.ValueChanged
         'สร้างตัวแปรเก็บค่าวันเกิด
         ' A 29 February birthday falls on 1 March in a year without that day.
         Dim datebirth As Date = New Date(Date.Today.Year, dayp_born.Value.Month, 1).AddDays(dayp_born.Value.Day - 1)
@@ -210,7 +210,7 @@ Public Class BasicForm
     '########################################################################################################################
 
     '#########################################################ปุ่มเพิ่มข้อมูลบุคคล###############################################################
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_per.Click
+    Private Sub save_per_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_per.Click
         ' Stays empty when neither radio button is checked, and the empty text is then saved. Both
         ' buttons share one container, so at most one is checked.
         Dim sex As String = ""
@@ -269,7 +269,7 @@ Public Class BasicForm
     '#####################################################################################################################################
 
     '####################################################ปุ่มแก้ไขข้อมูลบุคคล#####################################################
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edit_per.Click
+    Private Sub edit_per_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles edit_per.Click
         Dim sex As String = ""
 
         If RBsex1.Checked Then
@@ -330,8 +330,8 @@ Public Class BasicForm
     '########################################################################################################################
 
     '##########################################################ปุ่มค้นหาบุคคลที่จะเพิ่มประวัติสุขภาพ#########################################################
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_per.Click
-        Dim sexx As String
+    Private Sub btnSearch_per_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch_per.Click
+        Dim sex As String
         'ค้นหาตาม idper
         If Cbstr1.Text = "เลขที่บัตรประจำตัว" Then
             gSQL = "select * From mPersonal Where ID_Per = ?"
@@ -352,14 +352,14 @@ Public Class BasicForm
                 txt_fname.Text = dr.Item("F_name").ToString
                 txt_lname.Text = dr.Item("L_name").ToString
 
-                sexx = dr.Item("sex").ToString
-                If (sexx = "ชาย") Then
+                sex = dr.Item("sex").ToString
+                If (sex = "ชาย") Then
                     ' PerformClick checks this button, and the other one in the same container
                     ' becomes unchecked. A stored value matching neither text leaves the previous
                     ' choice in place.
                     RBsex1.PerformClick()
                 End If
-                If (sexx = "หญิง") Then
+                If (sex = "หญิง") Then
                     RBsex2.PerformClick()
                 End If
 
@@ -406,11 +406,11 @@ Public Class BasicForm
                 txt_idper.Text = dr.Item("ID_Per").ToString
                 txt_fname.Text = dr.Item("F_name").ToString
                 txt_lname.Text = dr.Item("L_name").ToString
-                sexx = dr.Item("sex").ToString
-                If (sexx = "ชาย") Then
+                sex = dr.Item("sex").ToString
+                If (sex = "ชาย") Then
                     RBsex1.PerformClick()
                 End If
-                If (sexx = "หญิง") Then
+                If (sex = "หญิง") Then
                     RBsex2.PerformClick()
                 End If
                 dayp_born.Value = dr.Item("Day_born").ToString
@@ -436,7 +436,7 @@ Public Class BasicForm
     '######################################################################################################################################
 
     '#######################################################ปุ่มลบข้อมูลที่เลือก###########################################################
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles del_per.Click
+    Private Sub del_per_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles del_per.Click
         Dim Answer As Integer
         Answer = MessageBox.Show("ต้องการลบข้อมูลหรือไม่", "แจ้งเตือน", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
@@ -460,7 +460,7 @@ Public Class BasicForm
     '######################################################################################################################################
 
     '################################################ปุ่มบันทึกข้อมูลร้านอาหาร######################################################
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_Res.Click
+    Private Sub save_Res_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles save_Res.Click
 
         Try
             ' The column list and the parameters below must match one to one, in order.
@@ -776,15 +776,15 @@ Public Class BasicForm
         Me.DGV_Devi.Columns(3).HeaderText = "จำนวนคงเหลือ"
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Call cleanPer()
     End Sub
 
-    Private Sub Button4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         Call cleanRes()
     End Sub
 
-    Private Sub Button5_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Call cleanDevi()
     End Sub
 

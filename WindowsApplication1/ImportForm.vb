@@ -74,7 +74,7 @@ Public Class ImportForm
     ''' Stores the displayed number as the last one used. Reading it back then gives the next
     ''' number: saving 42 makes getdocno_im show 43.
     ''' </summary>
-    Private Sub SaveDocNo_Ex()
+    Private Sub SaveDocNo_Im()
         'ปรับปรุงเลขที่ใบขายในเอกสารยืม
         sql = "Update RunEx_Device Set Run_No = ?"
         sql = sql & " Where Ex_No = 'IMP'"
@@ -88,7 +88,7 @@ Public Class ImportForm
         End With
     End Sub
 
-    Private Sub TextBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtser.KeyPress
+    Private Sub txtser_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtser.KeyPress
         ' The lookup runs only on Enter. The box is cleared whether or not a device is found, and
         ' a miss leaves the previous name in lbl_di.
         If e.KeyChar = Chr(13) Then
@@ -198,7 +198,7 @@ Public Class ImportForm
 
         MessageBox.Show("บันทึกรายการสำเร็จ")
         ' This must run before getdocno_im so the next number is one past this receipt.
-        Call SaveDocNo_Ex()  'บันทึกเลขที่เอกสาร
+        Call SaveDocNo_Im()  'บันทึกเลขที่เอกสาร
         Call getdocno_im()     'แสดงเลขที่ใบรับใหม่
         lv_imd.Items.Clear()
     End Sub

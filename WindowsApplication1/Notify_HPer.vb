@@ -37,7 +37,7 @@ Public Class Notify_HPer
         End With
 
     End Sub
-    Sub setgrid01()
+    Sub setgrid_pressure()
 
         Dim tb As New DataTable
         Dim cmd As New OleDbCommand
@@ -62,7 +62,7 @@ Public Class Notify_HPer
         End With
 
     End Sub
-    Sub setgrid02()
+    Sub setgrid_sugar()
 
         Dim tb As New DataTable
         Dim cmd As New OleDbCommand
@@ -86,7 +86,7 @@ Public Class Notify_HPer
         End With
 
     End Sub
-    Sub setgrid03()
+    Sub setgrid_disease()
 
         Dim tb As New DataTable
         Dim cmd As New OleDbCommand
@@ -145,9 +145,9 @@ Public Class Notify_HPer
             MessageBox.Show("กรุณาเลือกเกณฑ์ในการจำแนก", "กรุณาเลือกข้อมูล", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         End If
-        If ComboBox1.Text = "โรคประจำตัว" Then setgrid03()
-        If ComboBox1.Text = "ความดัน" Then setgrid01()
-        If ComboBox1.Text = "ปริมาณน้ำตาลในเลือด" Then setgrid02()
+        If ComboBox1.Text = "โรคประจำตัว" Then setgrid_disease()
+        If ComboBox1.Text = "ความดัน" Then setgrid_pressure()
+        If ComboBox1.Text = "ปริมาณน้ำตาลในเลือด" Then setgrid_sugar()
         ' The new table brings new columns, which need their headers again.
         Call columgrid()
     End Sub
