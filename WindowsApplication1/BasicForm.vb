@@ -235,7 +235,7 @@ Public Class BasicForm
                 .Parameters.AddWithValue("@ID_Per", txt_idper.Text)
                 .Parameters.AddWithValue("@F_name", txt_fname.Text)
                 .Parameters.AddWithValue("@L_name", txt_lname.Text)
-                .Parameters.AddWithValue("@sex", sex.ToString())
+                .Parameters.AddWithValue("@sex", sex)
                 ' CStr formats the date under the current culture, and the search reads it back
                 ' with the same implicit conversion, so saving and loading must run under the same
                 ' regional settings.
@@ -307,7 +307,7 @@ Public Class BasicForm
             .Parameters.Clear()
             .Parameters.AddWithValue("@F_name", txt_fname.Text)
             .Parameters.AddWithValue("@L_name", txt_lname.Text)
-            .Parameters.AddWithValue("@sex", sex.ToString())
+            .Parameters.AddWithValue("@sex", sex)
             .Parameters.AddWithValue("@Day_born", CStr(dayp_born.Value))
             .Parameters.AddWithValue("@Year_old", lbl_old.Text)
             .Parameters.AddWithValue("@Status_Per", stat1.Text)

@@ -20,8 +20,7 @@ Public Class GridRes
             .Connection = cnn
             dr = .ExecuteReader
             ' With no rows the DataSource is not set, so on first load the grid has no columns.
-            If Not dr.HasRows Then
-            Else
+            If dr.HasRows Then
                 gDataTable.Load(dr)
                 DataGridView1.DataSource = gDataTable
             End If

@@ -91,7 +91,7 @@ Public Class ImportForm
     Private Sub txtser_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtser.KeyPress
         ' The lookup runs only on Enter. The box is cleared whether or not a device is found, and
         ' a miss leaves the previous name in lbl_di.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ControlChars.Cr Then
             sql = "select * From mDevice Where ID_Device = ?"
             With cmd
                 .CommandType = CommandType.Text
