@@ -2,7 +2,7 @@ Public Class BasicFormTests
     Implements IClassFixture(Of FreshDatabase), IDisposable
 
     Private ReadOnly Forms As WindowsApplication1.My.MyProject.MyForms = WindowsApplication1.My.MyProject.Forms
-    Private Const Saved As String = "มีรหัสข้อมูลนี้แล้วไม่สามารถเพิ่มข้อมูลได้"
+    Private Const DuplicateId As String = "มีรหัสข้อมูลนี้แล้วไม่สามารถเพิ่มข้อมูลได้"
 
     Public Sub New(ByVal database As FreshDatabase)
         For Each table As String In {"mPersonal", "mRestaurant", "mDevice", "mOfficer"}
@@ -37,7 +37,7 @@ Public Class BasicFormTests
             Resident("1102", "มาลี", New Date(1985, 1, 2))
             Answer(Sub() .save_per.PerformClick())
             Resident("1102", "ซ้ำ", New Date(1985, 1, 2))
-            Assert.Equal({Saved}, Answer(Sub() .save_per.PerformClick()))
+            Assert.Equal({DuplicateId}, Answer(Sub() .save_per.PerformClick()))
             Assert.Equal("ซ้ำ", .txt_fname.Text)
 
             .Cbstr1.Text = "ชื่อจริง"
@@ -98,7 +98,7 @@ Public Class BasicFormTests
                 Assert.Equal({"บันทึกข้อมูลร้านอาหารสำเร็จ"}, Answer(Sub() .save_Res.PerformClick()))
             Next
             .txtIdRes.Text = "R1"
-            Assert.Equal({Saved}, Answer(Sub() .save_Res.PerformClick()))
+            Assert.Equal({DuplicateId}, Answer(Sub() .save_Res.PerformClick()))
 
             .CbRes.Text = "เลขที่ประจำร้าน"
             .txtResstr.Text = "R2"
@@ -136,7 +136,7 @@ Public Class BasicFormTests
             Assert.Equal({"D1", "D2"}, Column(.DGV_Devi, 0))
             Assert.Equal("3", Column(.DGV_Devi, 2)(0))
             .id_device.Text = "D1"
-            Assert.Equal({Saved}, Answer(Sub() .save_heat.PerformClick()))
+            Assert.Equal({DuplicateId}, Answer(Sub() .save_heat.PerformClick()))
 
             ClickCell(.DGV_Devi, 1)
             Assert.Equal("ผ้าพันแผล D2", .name_devi.Text)
@@ -212,7 +212,7 @@ Public Class BasicFormTests
             Next
             Assert.Equal({"V1", "V2"}, Column(.DataGridView1, 0))
             .txt_idoff.Text = "V1"
-            Assert.Equal({Saved}, Answer(Sub() .save_off.PerformClick()))
+            Assert.Equal({DuplicateId}, Answer(Sub() .save_off.PerformClick()))
 
             ClickCell(.DataGridView1, 1)
             Assert.Equal("อาสา V2", .txt_fname.Text)

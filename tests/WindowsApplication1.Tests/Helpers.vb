@@ -72,7 +72,7 @@ Public Module Grids
 
     ''' <summary>The values of one column of a grid, row by row.</summary>
     Public Function Column(ByVal grid As DataGridView, ByVal index As Integer) As List(Of String)
-        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) CStr(row.Cells(index).Value.ToString())).ToList()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(row) Not row.IsNewRow).Select(Function(row) row.Cells(index).Value.ToString()).ToList()
     End Function
 End Module
 

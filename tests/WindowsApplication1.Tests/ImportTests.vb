@@ -18,7 +18,7 @@ Public Class ImportTests
 
     Private Sub PressEnter(ByVal box As TextBox, ByVal text As String)
         box.Text = text
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(Chr(13))})
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, New Object() {New KeyPressEventArgs(ControlChars.Cr)})
     End Sub
 
     <Fact>
